@@ -110,9 +110,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub TTB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TTB.TextChanged
-        Dim str As String
-        Dim myStr0 As String = " `~!@#$%^&*()_+QWERTYUIOP{}|ASDFGHJKL:ZXCVBNM<>?qwertyuiop[]\asdfghjkl;'zxcvbnm,/"
-        str = myStr0
+        Dim str As String = " `~!@#$%^&*()_+QWERTYUIOP{}|ASDFGHJKL:ZXCVBNM<>?qwertyuiop[]\asdfghjkl;'zxcvbnm,/"
         Dim charr() As Char = str.ToCharArray
         If TTB.Text.IndexOfAny(charr) > -1 Then
             MsgBox("Numbers or decimals only please!", vbInformation, "OOPS")
@@ -124,9 +122,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub DTB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTB.TextChanged
-        Dim str As String
-        Dim myStr0 As String = " `~!@#$%^&*()_+QWERTYUIOP{}|ASDFGHJKL:ZXCVBNM<>?qwertyuiop[]\asdfghjkl;'zxcvbnm,/"
-        str = myStr0
+        Dim str As String = " `~!@#$%^&*()_+QWERTYUIOP{}|ASDFGHJKL:ZXCVBNM<>?qwertyuiop[]\asdfghjkl;'zxcvbnm,/"
         Dim charr() As Char = str.ToCharArray
         If DTB.Text.IndexOfAny(charr) > -1 Then
             MsgBox("Numbers or decimals only please!", vbInformation, "OOPS")

@@ -14,7 +14,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub calculate()
-        Dim RadV, Airv, Temp, Dist, Time, Timems As Double
+        Dim RadV, Airv, Temp, Dist, Speed, Timems As Double
 
         Try
             ' Implicit string-to-Double conversion throws on empty or non-numeric text, and the
@@ -30,12 +30,12 @@ Partial Public Class Main
                 ' 1.111851 + 1087.27 ≈ 1133.97 ft/s, so 20 ft gives about 17.637 ms.
                 Temp = Temp - 32
                 If M.Checked Then
-                    Time = ((RadV * Temp) + Airv) * 0.3048 ' For M
+                    Speed = ((RadV * Temp) + Airv) * 0.3048 ' For M
                     Label5.Text = "M."
                 End If
                 If Ft.Checked Then
                     Label5.Text = "ft."
-                    Time = ((RadV * Temp) + Airv) 'For FT
+                    Speed = ((RadV * Temp) + Airv) 'For FT
                 End If
             End If
 
@@ -45,23 +45,23 @@ Partial Public Class Main
                 Airv = 331.4
                 Temp = TTB.Text
                 If M.Checked Then
-                    Time = (RadV * Temp) + Airv ' For M
+                    Speed = (RadV * Temp) + Airv ' For M
                     Label5.Text = "M"
                 End If
                 If Ft.Checked Then
                     Label5.Text = "ft."
-                    Time = ((RadV * Temp) + Airv) * 3.28084 ' For FT
+                    Speed = ((RadV * Temp) + Airv) * 3.28084 ' For FT
                 End If
             End If
 
-            ' Time holds the speed of sound in distance units per second, so dividing by 1000
-            ' makes Dist / Time come out in milliseconds. At 20 °C and 20 m: 343.6 m/s becomes
+            ' Speed is the speed of sound in distance units per second, so dividing by 1000
+            ' makes Dist / Speed come out in milliseconds. At 20 °C and 20 m: 343.6 m/s becomes
             ' 0.3436 m/ms, and 20 / 0.3436 ≈ 58.207 ms.
-            Time = Time / 1000
+            Speed = Speed / 1000
 
-            ' If Time is zero the result is Infinity, and CDec then throws an overflow that is
+            ' If Speed is zero the result is Infinity, and CDec then throws an overflow that is
             ' also caught below.
-            Timems = Dist / Time
+            Timems = Dist / Speed
             ' Decimal.Round defaults to banker's rounding, so a midpoint goes to the even digit.
             Timems = System.Decimal.ToDouble(System.Decimal.Round(CDec(Timems), 3))
 
